@@ -335,10 +335,11 @@ Public Class Form1
 
     'メニュー[検索]
     Private Sub MenuKensaku_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuKensaku.Click
-        ' Read before the input box opens and before the text is replaced below. It is the cursor
-        ' offset in whatever text was showing when the menu was picked: the current chapter, or
-        ' the full text after an earlier search.
-        Dim result_pos As Int32 = TextBox1.SelectionStart
+        ' Read before the input box opens and before the text is replaced below. It is the end of
+        ' the selection in whatever text was showing when the menu was picked: the current
+        ' chapter, or the full text after an earlier search.
+        Dim result_pos As Int32 = TextBox1.SelectionStart + TextBox1.SelectionLength
+        Dim shown_text As String = TextBox1.Text
         ' Offset of the match in the full text, or -1 when there is none.
         Dim result_num As Int32
         Dim keyword As String
@@ -586,13 +587,16 @@ Public Class Form1
                         & all_content_chap(10) _
                         & all_content_chap(11)
 
+        ' An offset in a chapter means nothing in the full text, so a search from a chapter starts
+        ' at the top. Only from the full text does it go on after the selection, so searching
+        ' again for the same word finds the next place.
+        If TextBox1.Text <> shown_text Then
+            result_pos = 0
+        End If
+
         ' A culture-sensitive search under the current culture, starting at result_pos. The start
-        ' never exceeds the new length, because the full text contains every chapter and is longer
-        ' than any one of them. IndexOf also accepts a start equal to the length and returns -1
-        ' there. The offset is used as is. For example, with chapter 2 showing and the cursor at
-        ' offset 40, the search starts at offset 40 of the full text, which is still inside
-        ' chapter 1. After a match the selection begins at the match, so searching again for the
-        ' same word finds the same place.
+        ' never exceeds the length: it is 0, or it was read in this same text. IndexOf also
+        ' accepts a start equal to the length and returns -1 there.
         result_num = TextBox1.Text.IndexOf(keyword, result_pos)
 
         'テキストボックス内のある文字列の位置を調べる

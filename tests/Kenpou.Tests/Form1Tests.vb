@@ -65,15 +65,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Search_WordOnlyBeforeTheCursorOrNowhere_ShowsTheMessage()
+    Public Sub Search_FromAChapterThenAgain_FindsEachMatchThenShowsTheMessage()
         Using form As New Form1()
             form.Show()
-            ' 象徴 stands only in article 1, which is before the end of chapter 1.
+            ' 象徴 stands twice in article 1, in chapter 1. The cursor is at the end of chapter 2.
+            Chapters(form).SelectedIndex = 1
             Box(form).Select(Box(form).Text.Length, 0)
 
-            Assert.Equal({"検索:象徴が見つかりません"}, Search(form, "象徴"))
-            Assert.Equal(0, Box(form).SelectionLength)
+            Assert.Empty(Search(form, "象徴"))
+            Dim first As Int32 = Box(form).Text.IndexOf("象徴")
+            Assert.Equal(first, Box(form).SelectionStart)
 
+            Assert.Empty(Search(form, "象徴"))
+            Assert.Equal(Box(form).Text.IndexOf("象徴", first + 1), Box(form).SelectionStart)
+            Assert.Equal("象徴", Box(form).SelectedText)
+
+            Assert.Equal({"検索:象徴が見つかりません"}, Search(form, "象徴"))
             Assert.Equal({"検索:存在しない語が見つかりません"}, Search(form, "存在しない語"))
         End Using
     End Sub
