@@ -255,12 +255,12 @@ Public Class Form1
                     & "日本国民は、国家の名誉にかけ、全力をあげてこの崇高な理想と目的を達成することを誓ふ。" & vbCrLf & vbCrLf
 
         'テキストを変数に読み込む
-        Dim getlen As Byte
-        ' getlen is SelectedIndex + 1, so item 0 gives 1 and shows content_chap(0), and item 3
-        ' gives 4 and shows content_chap(3). With no selection SelectedIndex is -1 and getlen is
+        Dim item_num As Byte
+        ' item_num is SelectedIndex + 1, so item 0 gives 1 and shows content_chap(0), and item 3
+        ' gives 4 and shows content_chap(3). With no selection SelectedIndex is -1 and item_num is
         ' 0, which matches no Case. With twelve items the value stays between 0 and 12, which fits
         ' in a Byte.
-        getlen = ComboBox1.SelectedIndex() + 1
+        item_num = ComboBox1.SelectedIndex() + 1
         ' Starts empty, so a value outside 1 to 12 clears the box instead of keeping the previous
         ' text.
         Dim output_str As String = ""
@@ -268,7 +268,7 @@ Public Class Form1
 
         ' Case n shows slot n - 1. A new drop-down item needs both a new slot and a new Case, or
         ' choosing it shows an empty box.
-        Select Case getlen
+        Select Case item_num
             Case = 1
                 output_str = content_chap(0)
             Case = 2
